@@ -10,13 +10,16 @@ Public Class Extra
 
     Private Sub opTxt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opTxt.CheckedChanged
         If opTxt.Checked Then
-            Shell("cmd /c dir *.txt /b > files.txt", AppWinStyle.Hide)
+            ' The redirect makes files.txt before dir runs, so once cmd ends the list loses its own name.
+            Shell("cmd /c dir *.txt /b > files.txt", AppWinStyle.Hide, True)
+            IO.File.WriteAllLines("files.txt", Array.FindAll(IO.File.ReadAllLines("files.txt"), Function(name) name <> "files.txt"))
         End If
     End Sub
 
     Private Sub opAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opAll.CheckedChanged
         If opAll.Checked Then
-            Shell("cmd /c dir *.java + *.txt /b > files.txt", AppWinStyle.Hide)
+            Shell("cmd /c dir *.java + *.txt /b > files.txt", AppWinStyle.Hide, True)
+            IO.File.WriteAllLines("files.txt", Array.FindAll(IO.File.ReadAllLines("files.txt"), Function(name) name <> "files.txt"))
         End If
     End Sub
 End Class

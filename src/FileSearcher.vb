@@ -1,14 +1,14 @@
 Imports System.IO
 Public Class FileSearcher
     Public Sub Read()
-        Dim rdrFile As StreamReader = New StreamReader("files.txt")
+        Using rdrFile As StreamReader = New StreamReader("files.txt")
         ' files.txt holds one bare file name per line, and each is opened relative to the working
         ' folder.
         While Not rdrFile.EndOfStream
             Dim strFile As String
             strFile = rdrFile.ReadLine
             Main.txtJavaFiles.Text = strFile
-            Dim rdr As StreamReader = New StreamReader(Main.txtJavaFiles.Text)
+            Using rdr As StreamReader = New StreamReader(Main.txtJavaFiles.Text)
             Dim lineCnt As String
             lineCnt = 0
             While Not rdr.EndOfStream
@@ -20,8 +20,8 @@ Public Class FileSearcher
                     Main.txtFound.Text = Main.txtFound.Text & vbCrLf & "Found in: " & Main.txtJavaFiles.Text & "    " & "(line " & lineCnt & ")" & vbCrLf & "          " & strLine
                 End If
             End While
-            rdr.Close()
+            End Using
         End While
-        rdrFile.Close()
+        End Using
     End Sub
 End Class

@@ -50,9 +50,9 @@ Public Class TextSearcherTests
         Extra.Show()
         WaitForList("A.java", "B.java") ' shown, Extra checks .java at once
         Extra.opTxt.Checked = True
-        WaitForList("files.txt", "notes.txt")
+        WaitForList("notes.txt")
         Extra.opAll.Checked = True
-        WaitForList("A.java", "B.java", "files.txt", "notes.txt")
+        WaitForList("A.java", "B.java", "notes.txt")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
