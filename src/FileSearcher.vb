@@ -9,7 +9,7 @@ Public Class FileSearcher
             strFile = rdrFile.ReadLine
             Main.txtJavaFiles.Text = strFile
             Using rdr As StreamReader = New StreamReader(Main.txtJavaFiles.Text)
-            Dim lineCnt As String
+            Dim lineCnt As Integer
             lineCnt = 0
             While Not rdr.EndOfStream
                 lineCnt += 1
